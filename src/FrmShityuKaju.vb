@@ -13,8 +13,7 @@ Public Class FrmShityuKaju
     ''' </summary>
     Private Sub menuBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click, btnMain.Click, btnPrint.Click, btnReSetting.Click, btnAllPrint.Click, btnPre.Click, tsmCalc.Click
         ' Tags are the designer's strings "1" to "6" and are compared late-bound with the Integer
-        ' cases. tsmCalc has Tag "1" and is also handled by menuStrip_Click, so a menu click
-        ' reaches both handlers.
+        ' cases. tsmCalc has Tag "1", so ファイル → 計算開始 runs the same steps as 計算.
         Select Case sender.tag
             Case 1  '計算実行
                 Dim errCtrl As Control = Nothing
@@ -70,7 +69,7 @@ Public Class FrmShityuKaju
     ''' <summary>
     ''' メニューストリップをクリックした場合の動作
     ''' </summary>
-    Private Sub menuStrip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmExit.Click, tsmAllInputClear.Click, tsmStrCopy.Click, tsmStrCut.Click, tsmStrPaste.Click, tsmCalc.Click
+    Private Sub menuStrip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmExit.Click, tsmAllInputClear.Click, tsmStrCopy.Click, tsmStrCut.Click, tsmStrPaste.Click
         Select Case sender.name
             Case tsmExit.Name
                 '終了するか
