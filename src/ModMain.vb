@@ -33,7 +33,7 @@ Public Module ModMain
     ''' </summary>
     Public Sub LoadData()
         DS = New DataSet
-        DS.ReadXml(IO.Path.Combine(Application.StartupPath, "SakudoData.xml"))
+        DS.ReadXml(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SakudoData.xml"))
     End Sub
 
     ''' <summary>

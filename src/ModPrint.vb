@@ -8,7 +8,6 @@ Public Module ModPrint
     Public Sub PrintSheets(ByVal types As List(Of calcType), ByVal isKgf As Boolean, ByVal tyuusyaku As String)
         Dim page As Integer = 0
         Using doc As New PrintDocument
-            doc.DocumentName = My.Application.Info.Title
             doc.DefaultPageSettings.PaperSize = New PaperSize("A4", 827, 1169)
             AddHandler doc.PrintPage, _
                 Sub(sender As Object, e As PrintPageEventArgs)

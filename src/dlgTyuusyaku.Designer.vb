@@ -79,7 +79,7 @@ Partial Class dlgTyuusyaku
         Me.MinimizeBox = False
         Me.Name = "dlgTyuusyaku"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "印刷"
         Me.ResumeLayout(False)
         Me.PerformLayout()

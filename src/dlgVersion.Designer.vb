@@ -75,7 +75,7 @@ Partial Class dlgVersion
         Me.MinimizeBox = False
         Me.Name = "dlgVersion"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "バージョン情報"
         Me.ResumeLayout(False)
         Me.PerformLayout()
