@@ -49,6 +49,7 @@ Public Class FrmShityuKaju
                     dlg.TaniServe(False, 2)
                 End If
                 dlg.ShowDialog()
+                dlg.Dispose()
 
             Case 4  'メインメニュー
                 If MSG_MainMenuRe() = MsgBoxResult.No Then Exit Sub
@@ -64,6 +65,7 @@ Public Class FrmShityuKaju
                 Dim allPrint As FrmAllPrint
                 allPrint = New FrmAllPrint
                 allPrint.ShowDialog(Me)
+                allPrint.Dispose()
         End Select
     End Sub
     ''' <summary>
