@@ -44,9 +44,9 @@ Public Class FrmShityuKaju
             Case 3  '印刷
                 Dim dlg As New dlgTyuusyaku
                 If rdoKgf.Checked Then
-                    dlg.TaniServe(True, 2)
+                    dlg.TaniServe(True, calcType.SHITU)
                 Else
-                    dlg.TaniServe(False, 2)
+                    dlg.TaniServe(False, calcType.SHITU)
                 End If
                 dlg.ShowDialog()
                 dlg.Dispose()

@@ -9,8 +9,8 @@ Public Class dlgTyuusyaku
     ''' 印刷する単位と帳票を設定する
     ''' </summary>
     ''' <param name="isKgf">True: CGS単位系[kgf]、False: SI単位系[kN]</param>
-    ''' <param name="kind">帳票（2: 支柱の荷重計算）</param>
-    Public Sub TaniServe(ByVal isKgf As Boolean, ByVal kind As Integer)
+    ''' <param name="kind">帳票</param>
+    Public Sub TaniServe(ByVal isKgf As Boolean, ByVal kind As calcType)
         m_isKgf = isKgf
         m_type = kind
     End Sub
